@@ -2,19 +2,19 @@
 Public Class Form1Tests
     Implements IDisposable
 
-    Private ReadOnly Form As New Enclosure_Builder.Form1()
+    Private ReadOnly Window As New Enclosure_Builder.Form1()
     Private Caption, Message As String
 
     Public Sub New()
-        Form.Show() ' Form1_Load runs the reset
+        Window.Show() ' Form1_Load runs the reset
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Form.Dispose()
+        Window.Dispose()
     End Sub
 
     Private Function Ctl(ByVal name As String) As Control
-        Return Form.Controls.Find(name, True)(0)
+        Return Window.Controls.Find(name, True)(0)
     End Function
 
     Private Sub Check(ByVal name As String)
@@ -34,7 +34,7 @@ Public Class Form1Tests
         Dim closer As New Timer With {.Interval = 200}
         AddHandler closer.Tick, Sub()
                                     For Each f As Form In Application.OpenForms
-                                        If f IsNot Form Then
+                                        If f IsNot Window Then
                                             Caption = f.Text
                                             ' Mono's message box keeps its text in this field.
                                             Message = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f))
@@ -51,14 +51,14 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub StartShowsTheDefaults()
-        Assert.Equal("Subwoofer Enclosure Builder", Form.Text)
+        Assert.Equal("Subwoofer Enclosure Builder", Window.Text)
         Assert.True(CType(Ctl("rbSingle"), RadioButton).Checked)
         Assert.True(CType(Ctl("rbSquare"), RadioButton).Checked)
         Assert.True(CType(Ctl("rbHalf"), RadioButton).Checked)
         Assert.True(Ctl("txtDepth").Visible)
         Assert.False(Ctl("txtD1").Visible Or Ctl("txtD2").Visible)
         Assert.Equal("", Ctl("lblVolume").Text)
-        Assert.NotNull(Form.Icon)
+        Assert.NotNull(Window.Icon)
         Assert.NotNull(CType(Ctl("PictureBox1"), PictureBox).Image)
     End Sub
 
@@ -102,7 +102,7 @@ Public Class Form1Tests
         Assert.Equal("", Click("btnCalculate"))
         Assert.Equal("Invalid Value", Caption)
         Assert.Equal(named & " must be numeric and cannot be null!", Message)
-        Assert.Same(Ctl(bad), Form.ActiveControl)
+        Assert.Same(Ctl(bad), Window.ActiveControl)
     End Sub
 
     <Fact>
@@ -144,6 +144,6 @@ Public Class Form1Tests
     <Fact>
     Public Sub ExitClosesTheWindow()
         CType(Ctl("btnExit"), Button).PerformClick()
-        Assert.True(Form.IsDisposed)
+        Assert.True(Window.IsDisposed)
     End Sub
 End Class
