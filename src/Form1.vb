@@ -150,6 +150,7 @@ Public Class Form1
     ''' Swaps Depth for D1 and D2, the boxes CalcAngeledVolume reads.
     ''' </summary>
     Private Sub rbAngled_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbAngled.CheckedChanged
+        PictureBox1.Image.Dispose() ' Frees the picture shown before
         PictureBox1.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Enclosure.bmp"))
         lblDepth.Visible = False
         txtDepth.Visible = False
@@ -160,6 +161,7 @@ Public Class Form1
     End Sub
 
     Private Sub rbSquare_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbSquare.CheckedChanged
+        PictureBox1.Image.Dispose() ' Frees the picture shown before
         PictureBox1.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Enclosure2.bmp"))
         lblDepth.Visible = True
         txtDepth.Visible = True
